@@ -1,0 +1,85 @@
+Partial Public Class NewActiveReport1
+    Inherits DataDynamics.ActiveReports.ActiveReport3
+
+#Region "ActiveReports Designer generated code"
+    Friend WithEvents Line44 As DataDynamics.ActiveReports.Line
+    Friend WithEvents rptσc As DataDynamics.ActiveReports.Label
+    Friend WithEvents rptσ1_1 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label163 As DataDynamics.ActiveReports.Label
+    Friend WithEvents rptsf1 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label164 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label165 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Line45 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Label166 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label167 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label168 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Line46 As DataDynamics.ActiveReports.Line
+    Friend WithEvents rptM1max_1 As DataDynamics.ActiveReports.Label
+    Friend WithEvents rptZ_1 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label171 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label169 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label170 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Line47 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Label172 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label173 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label174 As DataDynamics.ActiveReports.Label
+    Friend WithEvents rptM2max_1 As DataDynamics.ActiveReports.Label
+    Friend WithEvents rptz_3 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label177 As DataDynamics.ActiveReports.Label
+    Friend WithEvents rptσ2 As DataDynamics.ActiveReports.Label
+    Friend WithEvents rptσ1 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label175 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label176 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label178 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Line49 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Label179 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label180 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Line50 As DataDynamics.ActiveReports.Line
+    Friend WithEvents rptσc_2 As DataDynamics.ActiveReports.Label
+    Friend WithEvents rptσ2_1 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label183 As DataDynamics.ActiveReports.Label
+    Friend WithEvents rptsf2 As DataDynamics.ActiveReports.Label
+    Friend WithEvents PageBreak3 As DataDynamics.ActiveReports.PageBreak
+    Friend WithEvents Label181 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label182 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label184 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label185 As DataDynamics.ActiveReports.Label
+    Friend WithEvents rptTani_YokoMage As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label186 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label187 As DataDynamics.ActiveReports.Label
+    Friend WithEvents rptTani_YokomageDoatsu As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label188 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label189 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label190 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Line51 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Label191 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label192 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label193 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label194 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label195 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Line52 As DataDynamics.ActiveReports.Line
+    Friend WithEvents rpt_x_BunboA As DataDynamics.ActiveReports.Label
+    Friend WithEvents rpt_x_BunboB As DataDynamics.ActiveReports.Label
+    Friend WithEvents rpt_x_Bunshi As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label196 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label197 As DataDynamics.ActiveReports.Label
+    Friend WithEvents rptx_2 As DataDynamics.ActiveReports.Label
+    Friend WithEvents rptx_3 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label203 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label204 As DataDynamics.ActiveReports.Label
+    Friend WithEvents rpt_Rb_1 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label205 As DataDynamics.ActiveReports.Label
+    Friend WithEvents rpt_θ As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label206 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label207 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Line53 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Label208 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label209 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label210 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Line54 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Label211 As DataDynamics.ActiveReports.Label
+    Friend WithEvents rpt_θ_1 As DataDynamics.ActiveReports.Label
+    Friend WithEvents rptRb_1 As DataDynamics.ActiveReports.Label
+#End Region
+
+End Class
