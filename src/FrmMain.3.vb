@@ -18,7 +18,7 @@ Partial Public Class FrmMain
 
 #Region "'---イベント"
 
-    Private Sub FrmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FrmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' When this check on Wire.mdb in C:/PLCData/ returns False, ShiyouKigenFlag is set before
         ' closing, so FormClosing skips both the exit prompt and the settings save.
@@ -89,7 +89,7 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' While ShiyouKigenFlag is True, the form closes with no prompt and no save.
     ''' </summary>
-    Private Sub FrmMain_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub FrmMain_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         If ShiyouKigenFlag = False Then
             Dim dialog As DialogResult = _
     Gslsn08.Win.Forms.MessageBoxCust.Show("プログラムを終了してもよろしいですか？", _
@@ -396,9 +396,9 @@ Partial Public Class FrmMain
             Exit Sub
         End If
         If txtNagasa1.Text <> "" Then
-            ' Upper limit is two thirds of the stake height, reduced by ToRoundDown to one decimal
+            ' Upper limit is two thirds of the stake height, reduced by MyRoundDown to one decimal
             ' and shown as ##0.0. For example, a height of 2.0 gives 1.333…, which becomes 1.3.
-            Dim ans As Decimal = ToRoundDown(CDec(txtNagasa1.Text) * 2 / 3, 1)
+            Dim ans As Decimal = MyRoundDown(CDec(txtNagasa1.Text) * 2 / 3, 1)
             line(lineCnt) = "　【入力可能範囲 0.1～" & Format(ans, "##0.0") & "(以下)】"
         End If
         For i As Integer = 0 To lineCnt

@@ -124,7 +124,7 @@ Partial Public Class FrmMain
             ' of 2.0 gives 1.333, so the height must lie between 0.1 and 1.3. It is taken from the
             ' already formatted diameter text.
             KomaExp = CDec(txtNagasa1.Text) * 2 / 3
-            KomaExp = ToRoundDown(KomaExp, 1)
+            KomaExp = MyRoundDown(KomaExp, 1)
             ' SDCminをさげてもよい case 実績
             If CheckValueScope(txtNagasa2, "0.1", Format(KomaExp, "##0.0"), , True) Then
 
@@ -165,7 +165,7 @@ Partial Public Class FrmMain
             If txtNagasa1.Text <> "" Then
 
                 Dim KomaExp As Decimal
-                KomaExp = ToRoundDown(CDec(txtNagasa1.Text) * 2 / 3, 1)
+                KomaExp = MyRoundDown(CDec(txtNagasa1.Text) * 2 / 3, 1)
                 ' SDCminをさげてもよい case 実績
                 If CheckValueScope(txtNagasa2, "0.1", Format(KomaExp, "##0.0"), , True) Then
 

@@ -47,7 +47,7 @@ Partial Public Class FrmMain
 				valDt.Rows(1)("掘削土の内部摩擦角") = Decimal.Parse(txtHoNaibuKaku.Text)
 				
 				valDt.Columns.Add("掘削土の単位重量", Type.GetType("System.Decimal"))
-				valDt.Rows(0)("掘削土の単位重量") = ToRoundDown(Decimal.Parse(Me.txtHoTaniWeight.Text), 2)
+				valDt.Rows(0)("掘削土の単位重量") = MyRoundDown(Decimal.Parse(Me.txtHoTaniWeight.Text), 2)
 				' The kN row is the kgf value times 9.80665, rounded to 2 places. For example 1.6
 				' becomes 15.69.
 				valDt.Rows(1)("掘削土の単位重量") = MathSn.MyRound(Decimal.Parse(Me.txtHoTaniWeight.Text) * 9.80665D, 2, False, "")
@@ -57,20 +57,20 @@ Partial Public Class FrmMain
 				valDt.Rows(1)("地山土の内部摩擦角") = Decimal.Parse(txtChiNaibuKaku.Text)
 
 				valDt.Columns.Add("地山土の単位重量", Type.GetType("System.Decimal"))
-				valDt.Rows(0)("地山土の単位重量") = ToRoundDown(Decimal.Parse(Me.txtChiTaniWeight.Text), 2)
+				valDt.Rows(0)("地山土の単位重量") = MyRoundDown(Decimal.Parse(Me.txtChiTaniWeight.Text), 2)
 				valDt.Rows(1)("地山土の単位重量") = MathSn.MyRound(Decimal.Parse(Me.txtChiTaniWeight.Text) * 9.80665D, 2, False, "")
 
 				valDt.Columns.Add("柵抗材質の許容曲げ応力", Type.GetType("System.Decimal"))
-				valDt.Rows(0)("柵抗材質の許容曲げ応力") = ToRoundDown(Decimal.Parse(txtMageOuryoku.Text), 2)
+				valDt.Rows(0)("柵抗材質の許容曲げ応力") = MyRoundDown(Decimal.Parse(txtMageOuryoku.Text), 2)
 				valDt.Rows(1)("柵抗材質の許容曲げ応力") = MathSn.MyRound(Decimal.Parse(txtMageOuryoku.Text) * 9.80665D, 2, False, "")
 
 				valDt.Columns.Add("@1(h)", Type.GetType("System.Decimal"))
-				valDt.Rows(0)("@1(h)") = ToRoundDown(Decimal.Parse(txtNagasa1.Text), 1)
-				valDt.Rows(1)("@1(h)") = ToRoundDown(Decimal.Parse(txtNagasa1.Text), 1)
+				valDt.Rows(0)("@1(h)") = MyRoundDown(Decimal.Parse(txtNagasa1.Text), 1)
+				valDt.Rows(1)("@1(h)") = MyRoundDown(Decimal.Parse(txtNagasa1.Text), 1)
 
 				valDt.Columns.Add("@2(c)", Type.GetType("System.Decimal"))
-				valDt.Rows(0)("@2(c)") = ToRoundDown(Decimal.Parse(txtNagasa2.Text), 1)
-				valDt.Rows(1)("@2(c)") = ToRoundDown(Decimal.Parse(txtNagasa2.Text), 1)
+				valDt.Rows(0)("@2(c)") = MyRoundDown(Decimal.Parse(txtNagasa2.Text), 1)
+				valDt.Rows(1)("@2(c)") = MyRoundDown(Decimal.Parse(txtNagasa2.Text), 1)
 
 				valDt.Columns.Add("@3(i)", Type.GetType("System.Decimal"))
 				valDt.Rows(0)("@3(i)") = Decimal.Parse(txtKakuI.Text)
@@ -85,20 +85,20 @@ Partial Public Class FrmMain
 				valDt.Rows(1)("@5(α)") = Decimal.Parse(txtKakuα.Text)
 
 				valDt.Columns.Add("@6(D)", Type.GetType("System.Decimal"))
-				valDt.Rows(0)("@6(D)") = ToRoundDown(Decimal.Parse(txtNagasa6.Text), 1)
-				valDt.Rows(1)("@6(D)") = ToRoundDown(Decimal.Parse(txtNagasa6.Text), 1)
+				valDt.Rows(0)("@6(D)") = MyRoundDown(Decimal.Parse(txtNagasa6.Text), 1)
+				valDt.Rows(1)("@6(D)") = MyRoundDown(Decimal.Parse(txtNagasa6.Text), 1)
 
 				valDt.Columns.Add("@7(a)", Type.GetType("System.Decimal"))
-				valDt.Rows(0)("@7(a)") = ToRoundDown(Decimal.Parse(txtNagasa7.Text), 1)
-				valDt.Rows(1)("@7(a)") = ToRoundDown(Decimal.Parse(txtNagasa7.Text), 1)
+				valDt.Rows(0)("@7(a)") = MyRoundDown(Decimal.Parse(txtNagasa7.Text), 1)
+				valDt.Rows(1)("@7(a)") = MyRoundDown(Decimal.Parse(txtNagasa7.Text), 1)
 
 				valDt.Columns.Add("@8(B1)", Type.GetType("System.Decimal"))
-				valDt.Rows(0)("@8(B1)") = ToRoundDown(Decimal.Parse(txtNagasa8.Text), 1)
-				valDt.Rows(1)("@8(B1)") = ToRoundDown(Decimal.Parse(txtNagasa8.Text), 1)
+				valDt.Rows(0)("@8(B1)") = MyRoundDown(Decimal.Parse(txtNagasa8.Text), 1)
+				valDt.Rows(1)("@8(B1)") = MyRoundDown(Decimal.Parse(txtNagasa8.Text), 1)
 
 				valDt.Columns.Add("@9(b)", Type.GetType("System.Decimal"))
-				valDt.Rows(0)("@9(b)") = ToRoundDown(Decimal.Parse(txtNagasa9.Text), 1)
-				valDt.Rows(1)("@9(b)") = ToRoundDown(Decimal.Parse(txtNagasa9.Text), 1)
+				valDt.Rows(0)("@9(b)") = MyRoundDown(Decimal.Parse(txtNagasa9.Text), 1)
+				valDt.Rows(1)("@9(b)") = MyRoundDown(Decimal.Parse(txtNagasa9.Text), 1)
 
 
 				valDt.Columns.Add("k'", Type.GetType("System.Decimal"))
@@ -130,7 +130,7 @@ Partial Public Class FrmMain
 				valDt.Rows(1)("掘削土の内部摩擦角") = Decimal.Parse(txtHoNaibuKaku.Text)
 
 				valDt.Columns.Add("掘削土の単位重量", Type.GetType("System.Decimal"))
-				valDt.Rows(0)("掘削土の単位重量") = ToRoundDown(Decimal.Parse(Me.txtHoTaniWeight.Text), 2)
+				valDt.Rows(0)("掘削土の単位重量") = MyRoundDown(Decimal.Parse(Me.txtHoTaniWeight.Text), 2)
 				valDt.Rows(1)("掘削土の単位重量") = MathSn.MyRound(Decimal.Parse(Me.txtHoTaniWeight.Text) * 9.80665D, 2, False, "")
 
 				valDt.Columns.Add("地山土の内部摩擦角", Type.GetType("System.Decimal"))
@@ -138,22 +138,22 @@ Partial Public Class FrmMain
 				valDt.Rows(1)("地山土の内部摩擦角") = Decimal.Parse(txtChiNaibuKaku.Text)
 
 				valDt.Columns.Add("地山土の単位重量", Type.GetType("System.Decimal"))
-				valDt.Rows(0)("地山土の単位重量") = ToRoundDown(Decimal.Parse(Me.txtChiTaniWeight.Text), 2)
+				valDt.Rows(0)("地山土の単位重量") = MyRoundDown(Decimal.Parse(Me.txtChiTaniWeight.Text), 2)
 				valDt.Rows(1)("地山土の単位重量") = MathSn.MyRound(Decimal.Parse(Me.txtChiTaniWeight.Text) * 9.80665D, 2, False, "")
 
 				valDt.Columns.Add("柵抗材質の許容曲げ応力", Type.GetType("System.Decimal"))
 				' In kN mode the entered stress is multiplied by 100 for row 1, and row 0 is that
 				' result divided by g. For example 14.0 gives 1400 and 142.76.
 				valDt.Rows(0)("柵抗材質の許容曲げ応力") = MathSn.MyRound((Decimal.Parse(txtMageOuryoku.Text) * 100) / 9.80665D, 2, False, "")
-				valDt.Rows(1)("柵抗材質の許容曲げ応力") = ToRoundDown(Decimal.Parse(txtMageOuryoku.Text) * 100, 2)
+				valDt.Rows(1)("柵抗材質の許容曲げ応力") = MyRoundDown(Decimal.Parse(txtMageOuryoku.Text) * 100, 2)
 
 				valDt.Columns.Add("@1(h)", Type.GetType("System.Decimal"))
-				valDt.Rows(0)("@1(h)") = ToRoundDown(Decimal.Parse(txtNagasa1.Text), 1)
-				valDt.Rows(1)("@1(h)") = ToRoundDown(Decimal.Parse(txtNagasa1.Text), 1)
+				valDt.Rows(0)("@1(h)") = MyRoundDown(Decimal.Parse(txtNagasa1.Text), 1)
+				valDt.Rows(1)("@1(h)") = MyRoundDown(Decimal.Parse(txtNagasa1.Text), 1)
 
 				valDt.Columns.Add("@2(c)", Type.GetType("System.Decimal"))
-				valDt.Rows(0)("@2(c)") = ToRoundDown(Decimal.Parse(txtNagasa2.Text), 1)
-				valDt.Rows(1)("@2(c)") = ToRoundDown(Decimal.Parse(txtNagasa2.Text), 1)
+				valDt.Rows(0)("@2(c)") = MyRoundDown(Decimal.Parse(txtNagasa2.Text), 1)
+				valDt.Rows(1)("@2(c)") = MyRoundDown(Decimal.Parse(txtNagasa2.Text), 1)
 
 				valDt.Columns.Add("@3(i)", Type.GetType("System.Decimal"))
 				valDt.Rows(0)("@3(i)") = Decimal.Parse(txtKakuI.Text)
@@ -168,26 +168,26 @@ Partial Public Class FrmMain
 				valDt.Rows(1)("@5(α)") = Decimal.Parse(txtKakuα.Text)
 
 				valDt.Columns.Add("@6(D)", Type.GetType("System.Decimal"))
-				valDt.Rows(0)("@6(D)") = ToRoundDown(Decimal.Parse(txtNagasa6.Text), 1)
-				valDt.Rows(1)("@6(D)") = ToRoundDown(Decimal.Parse(txtNagasa6.Text), 1)
+				valDt.Rows(0)("@6(D)") = MyRoundDown(Decimal.Parse(txtNagasa6.Text), 1)
+				valDt.Rows(1)("@6(D)") = MyRoundDown(Decimal.Parse(txtNagasa6.Text), 1)
 
 				valDt.Columns.Add("@7(a)", Type.GetType("System.Decimal"))
-				valDt.Rows(0)("@7(a)") = ToRoundDown(Decimal.Parse(txtNagasa7.Text), 1)
-				valDt.Rows(1)("@7(a)") = ToRoundDown(Decimal.Parse(txtNagasa7.Text), 1)
+				valDt.Rows(0)("@7(a)") = MyRoundDown(Decimal.Parse(txtNagasa7.Text), 1)
+				valDt.Rows(1)("@7(a)") = MyRoundDown(Decimal.Parse(txtNagasa7.Text), 1)
 
 				' ▼Excel計算書で常に1行目に値が入るため、行がずれ込まないようにする　2012/12/17
 				intGyo = intGyo + 1
 				' ▲ここまで
 				valDt.Columns.Add("@8(B1)", Type.GetType("System.Decimal"))
-				valDt.Rows(0)("@8(B1)") = ToRoundDown(Decimal.Parse(txtNagasa8.Text), 1)
-				valDt.Rows(1)("@8(B1)") = ToRoundDown(Decimal.Parse(txtNagasa8.Text), 1)
+				valDt.Rows(0)("@8(B1)") = MyRoundDown(Decimal.Parse(txtNagasa8.Text), 1)
+				valDt.Rows(1)("@8(B1)") = MyRoundDown(Decimal.Parse(txtNagasa8.Text), 1)
 
 				' ▼Excel計算書で常に1行目に値が入るため、行がずれ込まないようにする　2012/12/17
 				intGyo = intGyo + 1
 				' ▲ここまで
 				valDt.Columns.Add("@9(b)", Type.GetType("System.Decimal"))
-				valDt.Rows(0)("@9(b)") = ToRoundDown(Decimal.Parse(txtNagasa9.Text), 1)
-				valDt.Rows(1)("@9(b)") = ToRoundDown(Decimal.Parse(txtNagasa9.Text), 1)
+				valDt.Rows(0)("@9(b)") = MyRoundDown(Decimal.Parse(txtNagasa9.Text), 1)
+				valDt.Rows(1)("@9(b)") = MyRoundDown(Decimal.Parse(txtNagasa9.Text), 1)
 
 				valDt.Columns.Add("k'", Type.GetType("System.Decimal"))
 				' In kN mode the entered k' goes into row 1 as it is, and row 0 is divided by g.

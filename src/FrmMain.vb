@@ -85,7 +85,7 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' Message lines are held here, and the MAXLINE constant above caps them at 20.
     ''' </summary>
-    Private line() As String
+    Private line(MAXLINE) As String
     Private lineCnt As Integer
 
     ' メッセージ
