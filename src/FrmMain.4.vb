@@ -352,6 +352,122 @@ Handles Anzenpar4.GotFocus
             End If
         End If
     End Sub
+    Private Sub cmdDoshitsuKei_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmdDoshitsuKei.SelectedIndexChanged
+        ' 参考値連動がオンの場合のみ、地盤の土質係数(×10^6 kg/m3)を設定する。SIは×9.80665
+        If tsmSankouRendou.Checked Then
+            Dim keisu As Decimal = 0
+            Select Case cmdDoshitsuKei.SelectedIndex
+                Case 1
+                    keisu = 4.0D
+                Case 2
+                    keisu = 3.0D
+                Case 3
+                    keisu = 2.0D
+                Case 4
+                    keisu = 0.8D
+            End Select
+            If keisu = 0 Then
+                txtChiDoshitsu.Text = ""
+            ElseIf rdoKgf.Checked Then
+                txtChiDoshitsu.Text = Format(keisu, "##0.00")
+            Else
+                txtChiDoshitsu.Text = Format(keisu * 9.80665D, "##0.00")
+            End If
+        End If
+    End Sub
+
+    '単位系 集約
+    Private Sub rdoKgf_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles rdoKgf.Enter, rdoKn.Enter
+        '単位系の切り替え処理中は表示しない
+        If _FlagTaniChangeing Then
+            Exit Sub
+        End If
+
+        lineCnt = 0
+        line(lineCnt) = "　<<入力単位の切替>>"
+        lineCnt = lineCnt + 1
+        line(lineCnt) = ""
+        lineCnt = lineCnt + 1
+        line(lineCnt) = "　入力する単位系を選択"
+        lineCnt = lineCnt + 1
+        line(lineCnt) = "　" + MSGKGF
+        lineCnt = lineCnt + 1
+        line(lineCnt) = "　" + MSGKN
+
+        For n As Integer = 0 To lineCnt
+            If line(n) = "" Then
+                line(n) = " "
+            End If
+            If n = 0 Then
+                rtxtMessage.Text = line(n) + Environment.NewLine
+            ElseIf n = MAXLINE Then
+                rtxtMessage.AppendText(line(n))
+            ElseIf n <> MAXLINE AndAlso n <> 0 Then
+                rtxtMessage.AppendText(Convert.ToString(line(n)) + Environment.NewLine)
+            End If
+        Next
+    End Sub
+
+    Private Sub tsmAllInputClear_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmAllInputClear.Click
+        ControlValueClear()
+    End Sub
+
+    '切り取り・コピー・貼り付け(フォーカスのあるテキストボックス)
+    Private Sub tsmStrCut_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmStrCut.Click
+        If TypeOf Me.ActiveControl Is TextBox Then
+            DirectCast(Me.ActiveControl, TextBox).Cut()
+        End If
+    End Sub
+
+    Private Sub tsmStrCopy_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmStrCopy.Click
+        If TypeOf Me.ActiveControl Is TextBox Then
+            DirectCast(Me.ActiveControl, TextBox).Copy()
+        End If
+    End Sub
+
+    Private Sub tsmStrPaste_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmStrPaste.Click
+        If TypeOf Me.ActiveControl Is TextBox Then
+            DirectCast(Me.ActiveControl, TextBox).Paste()
+        End If
+    End Sub
+
+    Private Sub tsmSaveSetting_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmSaveSetting.Click
+        SaveSetting()
+    End Sub
+
+    '単位変換電卓
+    Private Sub tsmTaniTransCalc_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmTaniTransCalc.Click
+        tsmTaniTransCalc.Enabled = False
+        Dim dlg As New dlgUnitChange
+        dlg.Show(Me)
+    End Sub
+
+    '木材許容応力度一覧
+    Private Sub tsmJibanSyogen_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmJibanSyogen.Click
+        tsmJibanSyogen.Enabled = False
+        Dim dlg As New dlgMokuzaiKyoyou
+        dlg.Show(Me)
+    End Sub
+
+    '地山土の土質係数参考値一覧
+    Private Sub tsmJiyamadoshitsu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmJiyamadoshitsu.Click
+        tsmJiyamadoshitsu.Enabled = False
+        Dim dlg As New dlgJibanSankou
+        dlg.Show(Me)
+    End Sub
+
+    'バージョン情報
+    Private Sub tsmVersion_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmVersion.Click
+        With My.Application.Info
+            MessageBoxCust.Show(.Title + Environment.NewLine + "バージョン " + .Version.ToString, _
+                                "バージョン情報", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End With
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
+        CheckTXTtoSUUJI(txtNagasa1)
+    End Sub
+
 #Region "KeyPress"
     ''' <summary>
     ''' 連節寸法、柵杭間隔、地山の込み重量、地山の土質係数、m、δ係数 TextKeypress
@@ -381,7 +497,7 @@ Anzenpar2.KeyPress, Anzenpar3.KeyPress, Anzenpar4.KeyPress, txtMageOuryoku.KeyPr
     End Sub
     Private Sub Anzenpar1_KeyPress(ByVal sender As Object, _
     ByVal e As System.Windows.Forms.KeyPressEventArgs) _
-    Handles txtChiNaibuKaku.KeyPress, txtKakuI.KeyPress, txtKakuθ.KeyPress, txtKakuα.KeyPress
+    Handles txtChiNaibuKaku.KeyPress, txtKakuI.KeyPress, txtKakuθ.KeyPress, txtKakuα.KeyPress, txtHoNaibuKaku.KeyPress
         Dim keypress As Short = Asc(e.KeyChar)
         ' Same filter without 46, so these angle fields accept whole numbers only.
         If (Chr(keypress) >= "0" And Chr(keypress) <= "9" Or Chr(keypress) = vbBack Or keypress = 13) = False Then

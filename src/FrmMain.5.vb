@@ -71,7 +71,7 @@ Partial Public Class FrmMain
         End If
 
         ' Unit weights accept 1.00 to 3.00 and are kept to two decimals.
-        If CheckValueScope(txtHoTaniWeight, "1.00", "3.00", , True) Then
+        If CheckValueScope(txtHoTaniWeight, "1.00", "3.00") Then
             If txtHoTaniWeight.Text <> "" Then txtHoTaniWeight.Text = Format(MyRoundDown(txtHoTaniWeight.Text, 2), "##0.00")
         Else
             Exit Sub
@@ -102,7 +102,7 @@ Partial Public Class FrmMain
             Exit Sub
         End If
 
-        If CheckValueScope(txtChiTaniWeight, "1.00", "3.00", , True) Then
+        If CheckValueScope(txtChiTaniWeight, "1.00", "3.00") Then
             If txtChiTaniWeight.Text <> "" Then txtChiTaniWeight.Text = Format(MyRoundDown(txtChiTaniWeight.Text, 2), "##0.00")
         Else
             Exit Sub
@@ -115,7 +115,7 @@ Partial Public Class FrmMain
             Exit Sub
         End If
 
-        If CheckValueScope(txtNagasa1, "0.5", "3.0", , True) Then
+        If CheckValueScope(txtNagasa1, "0.5", "3.0") Then
 
             If txtNagasa1.Text <> "" Then txtNagasa1.Text = Format(MyRoundDown(txtNagasa1.Text, 1), "##0.0")
 
@@ -126,7 +126,7 @@ Partial Public Class FrmMain
             KomaExp = CDec(txtNagasa1.Text) * 2 / 3
             KomaExp = MyRoundDown(KomaExp, 1)
             ' SDCminをさげてもよい case 実績
-            If CheckValueScope(txtNagasa2, "0.1", Format(KomaExp, "##0.0"), , True) Then
+            If CheckValueScope(txtNagasa2, "0.1", Format(KomaExp, "##0.0")) Then
 
 
                 If txtNagasa2.Text <> "" Then txtNagasa2.Text = Format(MyRoundDown(txtNagasa2.Text, 1), "##0.0")
@@ -167,7 +167,7 @@ Partial Public Class FrmMain
                 Dim KomaExp As Decimal
                 KomaExp = MyRoundDown(CDec(txtNagasa1.Text) * 2 / 3, 1)
                 ' SDCminをさげてもよい case 実績
-                If CheckValueScope(txtNagasa2, "0.1", Format(KomaExp, "##0.0"), , True) Then
+                If CheckValueScope(txtNagasa2, "0.1", Format(KomaExp, "##0.0")) Then
 
                     If txtNagasa2.Text <> "" Then txtNagasa2.Text = Format(MyRoundDown(txtNagasa2.Text, 1), "##0.0")
 
@@ -247,7 +247,7 @@ Partial Public Class FrmMain
 
 
         ' The smaller side accepts the same 5.0 to 30.0 range as the larger side.
-        If CheckValueScope(txtNagasa6, "5.0", "30.0", , True) Then
+        If CheckValueScope(txtNagasa6, "5.0", "30.0") Then
 
             If txtNagasa6.Text <> "" Then txtNagasa6.Text = Format(MyRoundDown(txtNagasa6.Text, 1), "##0.0")
         Else
@@ -265,7 +265,7 @@ Partial Public Class FrmMain
         End If
 
 
-        If CheckValueScope(txtNagasa7, "5.0", "30.0", , True) Then
+        If CheckValueScope(txtNagasa7, "5.0", "30.0") Then
             If txtNagasa7.Text <> "" Then txtNagasa7.Text = Format(MyRoundDown(txtNagasa7.Text, 1), "##0.0")
         Else
             Exit Sub
@@ -282,7 +282,7 @@ Partial Public Class FrmMain
 
 
         ' The pipe length accepts 0.2 to 3.0.
-        If CheckValueScope(txtNagasa8, "0.2", "3.0", , True) Then
+        If CheckValueScope(txtNagasa8, "0.2", "3.0") Then
             If txtNagasa8.Text <> "" Then txtNagasa8.Text = Format(MyRoundDown(txtNagasa8.Text, 1), "##0.0")
         Else
             Exit Sub
@@ -299,7 +299,7 @@ Partial Public Class FrmMain
         End If
 
 
-        If CheckValueScope(txtNagasa9, "5.0", "30.0", , True) Then
+        If CheckValueScope(txtNagasa9, "5.0", "30.0") Then
             If txtNagasa9.Text <> "" Then txtNagasa9.Text = Format(MyRoundDown(txtNagasa9.Text, 1), "##0.0")
         Else
             Exit Sub
@@ -318,13 +318,13 @@ Partial Public Class FrmMain
         ' The allowed range depends on the selected unit: 0.10 to 7.00 in kgf and 1.00 to 70.00
         ' otherwise, ten times larger.
         If rdoKgf.Checked = True Then
-            If CheckValueScope(txtChiDoshitsu, "0.10", "7.00", , True) Then
+            If CheckValueScope(txtChiDoshitsu, "0.10", "7.00") Then
                 If txtChiDoshitsu.Text <> "" Then txtChiDoshitsu.Text = Format(MyRoundDown(txtChiDoshitsu.Text, 2), "##0.00")
             End If
 
         Else
 
-            If CheckValueScope(txtChiDoshitsu, "1.00", "70.00", , True) Then
+            If CheckValueScope(txtChiDoshitsu, "1.00", "70.00") Then
                 If txtChiDoshitsu.Text <> "" Then txtChiDoshitsu.Text = Format(MyRoundDown(txtChiDoshitsu.Text, 2), "##0.00")
             End If
         End If
@@ -338,7 +338,7 @@ Partial Public Class FrmMain
 
 
         ' Each safety factor accepts 1.00 to 10.00 and is kept to two decimals.
-        If CheckValueScope(Anzenpar1, "1.00", "10.00", , True) Then
+        If CheckValueScope(Anzenpar1, "1.00", "10.00") Then
             If Anzenpar1.Text <> "" Then Anzenpar1.Text = Format(MyRoundDown(Anzenpar1.Text, 2), "##0.00")
         Else
             Exit Sub
@@ -352,7 +352,7 @@ Partial Public Class FrmMain
         End If
 
 
-        If CheckValueScope(Anzenpar2, "1.00", "10.00", , True) Then
+        If CheckValueScope(Anzenpar2, "1.00", "10.00") Then
             If Anzenpar2.Text <> "" Then Anzenpar2.Text = Format(MyRoundDown(Anzenpar2.Text, 2), "##0.00")
         Else
             Exit Sub
@@ -366,7 +366,7 @@ Partial Public Class FrmMain
         End If
 
 
-        If CheckValueScope(Anzenpar3, "1.00", "10.00", , True) Then
+        If CheckValueScope(Anzenpar3, "1.00", "10.00") Then
             If Anzenpar3.Text <> "" Then Anzenpar3.Text = Format(MyRoundDown(Anzenpar3.Text, 2), "##0.00")
         Else
             Exit Sub
@@ -380,7 +380,7 @@ Partial Public Class FrmMain
         End If
 
 
-        If CheckValueScope(Anzenpar4, "1.00", "10.00", , True) Then
+        If CheckValueScope(Anzenpar4, "1.00", "10.00") Then
             If Anzenpar4.Text <> "" Then Anzenpar4.Text = Format(MyRoundDown(Anzenpar4.Text, 2), "##0.00")
         Else
             Exit Sub
@@ -400,7 +400,7 @@ Partial Public Class FrmMain
             CheckValueScope(txtMageOuryoku, "10", "3000", , True)
         Else
 
-            If CheckValueScope(txtMageOuryoku, "1.0", "300.0", , True) Then
+            If CheckValueScope(txtMageOuryoku, "1.0", "300.0") Then
                 If txtMageOuryoku.Text <> "" Then txtMageOuryoku.Text = Format(MyRoundDown(txtMageOuryoku.Text, 1), "##0.0")
             End If
         End If
