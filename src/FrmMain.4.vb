@@ -261,6 +261,11 @@ Handles Anzenpar4.GotFocus
         Next
     End Sub
 
+    'ワイヤ選択
+    Private Sub cmbWireSyurui_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbWireSyurui.SelectedIndexChanged
+        intWireIndex = cmbWireSyurui.SelectedIndex
+    End Sub
+
     '地盤 集約
     Private Sub cmdDoshitsuKei_GotFocus(ByVal sender As Object, ByVal e As EventArgs) _
    Handles cmdDoshitsuKei.GotFocus

@@ -390,10 +390,12 @@ Partial Public Class FrmMain
 			valDt.Rows(0)("安全率4") = CType(Anzenpar4.Text, Decimal)
 			valDt.Rows(1)("安全率4") = CType(Anzenpar4.Text, Decimal)
 
+			'計算済
+			FlagCal = True
 
 		Catch exp As System.DivideByZeroException
-			' FlagCal must be True for the report to open. Here it is set to False only on
-			' division by zero.
+			' FlagCal must be True for the report to open: it is set when the calculation
+			' completes and cleared on division by zero.
 			FlagCal = False
 			MsgBox("0除算が発生しています。入力データを確認して下さい。", MsgBoxStyle.Exclamation)
 			' Reset drops all columns and rows, so the next click can add the same columns again.

@@ -8,6 +8,9 @@ Public Class dlgTyuusyaku
     'OK：注釈を保持して印刷プレビューを表示
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         Ipbox = txtTyuusyaku.Text
+        Using frm As New FrmActiveReport
+            frm.ShowDialog(Me)
+        End Using
         Me.Close()
     End Sub
 

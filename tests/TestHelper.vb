@@ -114,3 +114,40 @@ Public Class DialogCloser
         timer.Dispose()
     End Sub
 End Class
+
+''' <summary>
+''' One input set typed into the main window, as a user fills it.
+''' </summary>
+Public Module Inputs
+
+    Public Sub Fill(ByVal frm As FrmMain, Optional ByVal anzen3 As String = "4.00")
+        Dim kgf As Boolean = frm.rdoKgf.Checked
+        Dim texts As New Dictionary(Of String, String) From {
+            {"txtTettoNo", "A-1"}, {"txtHoNaibuKaku", "30"}, {"txtHoTaniWeight", "1.80"}, {"txtChiNaibuKaku", "30"},
+            {"txtChiTaniWeight", "1.80"}, {"txtChiDoshitsu", If(kgf, "4.00", "39.23")}, {"txtMageOuryoku", If(kgf, "135", "13.2")},
+            {"txtNagasa1", "2.0"}, {"txtNagasa2", "0.5"}, {"txtKakuI", "0"}, {"txtKakuθ", "30"}, {"txtKakuα", "0"},
+            {"txtNagasa6", "10.0"}, {"txtNagasa7", "15.0"}, {"txtNagasa8", "1.0"}, {"txtNagasa9", "15.0"},
+            {"Anzenpar1", "1.00"}, {"Anzenpar2", "1.00"}, {"Anzenpar3", anzen3}, {"Anzenpar4", "1.00"}}
+        For Each pair In texts
+            frm.Controls.Find(pair.Key, True)(0).Text = pair.Value
+        Next
+        Ctl(Of ComboBox)(frm, "cmdDoshitsuKei").SelectedIndex = 1
+        Ctl(Of ComboBox)(frm, "cmbZaishi").SelectedIndex = 1
+        Ctl(Of ComboBox)(frm, "cmbWireSyurui").SelectedIndex = 1
+    End Sub
+
+    ''' <summary>
+    ''' Presses 計算; while the result window is open, onResult sees it (valDt is still filled).
+    ''' </summary>
+    Public Function Calculate(ByVal frm As FrmMain, ByVal onResult As Action(Of FrmCalResult)) As DialogCloser
+        Dim closer As New DialogCloser()
+        closer.OnDialog = Sub(f)
+                              If TypeOf f Is FrmCalResult Then onResult(DirectCast(f, FrmCalResult))
+                              f.Close()
+                          End Sub
+        frm.btnKeisan.PerformClick()
+        closer.Dispose()
+        Return closer
+    End Function
+
+End Module
