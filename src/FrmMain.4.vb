@@ -413,6 +413,18 @@ Handles Anzenpar4.GotFocus
         Next
     End Sub
 
+    'ワイヤ・ロープデータメンテナンス
+    Private Sub ワイヤロープデータメンテナンスToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ワイヤロープデータメンテナンスToolStripMenuItem.Click
+        Using frm As New FrmWire
+            frm.ShowDialog(Me)
+        End Using
+        'ワイヤ情報を読み直し、一覧を作り直す
+        Showndt = SharedProject.ClsDB.GetDtWire
+        dt = Showndt.Copy
+        cmbWireSyurui.Items.Clear()
+        Call cmbWireSet()
+    End Sub
+
     Private Sub tsmAllInputClear_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmAllInputClear.Click
         ControlValueClear()
     End Sub

@@ -536,12 +536,12 @@ Partial Public Class NewActiveReport1
         Me.rptK1.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
         Me.rptK1.Height = 0.1875!
         Me.rptK1.HyperLink = Nothing
-        Me.rptK1.Left = 4.729167!
+        Me.rptK1.Left = 4.59375!
         Me.rptK1.Name = "rptK1"
         Me.rptK1.Style = "ddo-char-set: 1; text-align: right; font-family: ＭＳ 明朝; "
         Me.rptK1.Text = ""
         Me.rptK1.Top = 2.90625!
-        Me.rptK1.Width = 0.40625!
+        Me.rptK1.Width = 0.5416667!
         Me.rptTaniC1.Border.BottomColor = System.Drawing.Color.Black
         Me.rptTaniC1.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
         Me.rptTaniC1.Border.LeftColor = System.Drawing.Color.Black
