@@ -430,21 +430,16 @@ Handles Anzenpar4.GotFocus
     End Sub
 
     '切り取り・コピー・貼り付け(フォーカスのあるテキストボックス)
-    Private Sub tsmStrCut_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmStrCut.Click
+    Private Sub tsmStrCut_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmStrCut.Click, tsmStrCopy.Click, tsmStrPaste.Click
         If TypeOf Me.ActiveControl Is TextBox Then
-            DirectCast(Me.ActiveControl, TextBox).Cut()
-        End If
-    End Sub
-
-    Private Sub tsmStrCopy_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmStrCopy.Click
-        If TypeOf Me.ActiveControl Is TextBox Then
-            DirectCast(Me.ActiveControl, TextBox).Copy()
-        End If
-    End Sub
-
-    Private Sub tsmStrPaste_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmStrPaste.Click
-        If TypeOf Me.ActiveControl Is TextBox Then
-            DirectCast(Me.ActiveControl, TextBox).Paste()
+            Dim txt As TextBox = DirectCast(Me.ActiveControl, TextBox)
+            If sender Is tsmStrCut Then
+                txt.Cut()
+            ElseIf sender Is tsmStrCopy Then
+                txt.Copy()
+            Else
+                txt.Paste()
+            End If
         End If
     End Sub
 
