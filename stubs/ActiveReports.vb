@@ -136,7 +136,6 @@ Namespace DataDynamics.ActiveReports
     Public MustInherit Class Section
         Public Property Name As String
         Public Property Height As Single
-        Public Property CanGrow As Boolean = True
         Public ReadOnly Property Controls As New ControlCollection
     End Class
 
