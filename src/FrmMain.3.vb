@@ -25,6 +25,7 @@ Partial Public Class FrmMain
         If Not FileIsNotFound("C:/PLCData/", "Wire.mdb") Then
             ShiyouKigenFlag = True
             Me.Close()
+            Exit Sub
         End If
 
         ' flag stays True through all the option, unit and combo filling below and is cleared only
