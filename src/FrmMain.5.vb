@@ -119,22 +119,24 @@ Partial Public Class FrmMain
 
             If txtNagasa1.Text <> "" Then txtNagasa1.Text = Format(MyRoundDown(txtNagasa1.Text, 1), "##0.0")
 
-            Dim KomaExp As Decimal
-            ' The height limit is two thirds of the diameter cut to one decimal, e.g. a diameter
-            ' of 2.0 gives 1.333, so the height must lie between 0.1 and 1.3. It is taken from the
-            ' already formatted diameter text.
-            KomaExp = CDec(txtNagasa1.Text) * 2 / 3
-            KomaExp = MyRoundDown(KomaExp, 1)
-            ' SDCminをさげてもよい case 実績
-            If CheckValueScope(txtNagasa2, "0.1", Format(KomaExp, "##0.0")) Then
+            If txtNagasa1.Text <> "" Then
+                Dim KomaExp As Decimal
+                ' The height limit is two thirds of the diameter cut to one decimal, e.g. a diameter
+                ' of 2.0 gives 1.333, so the height must lie between 0.1 and 1.3. It is taken from the
+                ' already formatted diameter text.
+                KomaExp = CDec(txtNagasa1.Text) * 2 / 3
+                KomaExp = MyRoundDown(KomaExp, 1)
+                ' SDCminをさげてもよい case 実績
+                If CheckValueScope(txtNagasa2, "0.1", Format(KomaExp, "##0.0")) Then
 
 
-                If txtNagasa2.Text <> "" Then txtNagasa2.Text = Format(MyRoundDown(txtNagasa2.Text, 1), "##0.0")
+                    If txtNagasa2.Text <> "" Then txtNagasa2.Text = Format(MyRoundDown(txtNagasa2.Text, 1), "##0.0")
 
-            Else
-                ' If the height fails against the new limit, lbl_c and lblh both keep their
-                ' colour.
-                Exit Sub
+                Else
+                    ' If the height fails against the new limit, lbl_c and lblh both keep their
+                    ' colour.
+                    Exit Sub
+                End If
             End If
 
             lbl_c.ForeColor = Color.Black

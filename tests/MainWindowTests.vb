@@ -143,6 +143,7 @@ Public Class MainWindowTests
             Assert.That(Text("txtNagasa1"), [Is].EqualTo("9.9"))
             TypeInto(frm, "txtNagasa1", "2.25")
             Assert.That(Text("txtNagasa1"), [Is].EqualTo("2.2"))
+            TypeInto(frm, "txtNagasa1", "")
             TypeInto(frm, "Anzenpar1", "1.5")
             Assert.That(Text("Anzenpar1"), [Is].EqualTo("1.50"))
             Assert.That(closer.Captions.Count, [Is].EqualTo(1))
