@@ -206,13 +206,12 @@ Partial Public Class FrmMain
 
 			Dim naibuKaku, takiNaibuKaku, ikaku, θkaku, αkaku As Double
 			' Degrees become radians with pi taken as 3.14159, for example 30 becomes 0.5236.
-			' Integer.Parse accepts only whole numbers, although the same text went through
-			' Decimal.Parse above.
-			naibuKaku = (Integer.Parse(txtHoNaibuKaku.Text) * 3.14159D) / 180		'掘削土の内部摩擦角(rad)
-			takiNaibuKaku = (Integer.Parse(txtChiNaibuKaku.Text) * 3.14159D) / 180  '地山土の内部摩擦角(rad)
-			ikaku = (Integer.Parse(txtKakuI.Text) * 3.14159D) / 180					'i？(rad)
-			θkaku = (Integer.Parse(txtKakuθ.Text) * 3.14159D) / 180					'θ(rad)
-			αkaku = (Integer.Parse(txtKakuα.Text) * 3.14159D) / 180					'α(rad)
+			' The text is parsed with Decimal.Parse, the same as above.
+			naibuKaku = (Decimal.Parse(txtHoNaibuKaku.Text) * 3.14159D) / 180		'掘削土の内部摩擦角(rad)
+			takiNaibuKaku = (Decimal.Parse(txtChiNaibuKaku.Text) * 3.14159D) / 180  '地山土の内部摩擦角(rad)
+			ikaku = (Decimal.Parse(txtKakuI.Text) * 3.14159D) / 180					'i？(rad)
+			θkaku = (Decimal.Parse(txtKakuθ.Text) * 3.14159D) / 180					'θ(rad)
+			αkaku = (Decimal.Parse(txtKakuα.Text) * 3.14159D) / 180					'α(rad)
 
 			valDt.Columns.Add("主働土圧係数 ka", Type.GetType("System.Decimal"))
 			' Active earth pressure coefficient. For phi = 30 and i = 0: 2 * 0.5 * 0.5 / 1 = 0.5,
@@ -264,8 +263,8 @@ Partial Public Class FrmMain
 			valDt.Rows(1)("h1'の値") = Math.Round((CDec(valDt.Rows(1)("@1(h)")) * 2 / 3) - CDec(valDt.Rows(1)("@2(c)")), 2, MidpointRounding.AwayFromZero)
 
 			valDt.Columns.Add("Raの値", Type.GetType("System.Decimal"))
-			valDt.Rows(0)("Raの値") = Math.Round(((CDec(valDt.Rows(0)("主働土圧 P1")) * CDec(valDt.Rows(0)("@1(h)")) * 1) / 2) * ((2 / 3) * CDec(valDt.Rows(0)("@1(h)")) - CDec(valDt.Rows(0)("@2(c)"))) / CDec(valDt.Rows(0)("h'の値")), 2, MidpointRounding.AwayFromZero)
-			valDt.Rows(1)("Raの値") = Math.Round(((CDec(valDt.Rows(1)("主働土圧 P1")) * CDec(valDt.Rows(1)("@1(h)")) * 1) / 2) * ((2 / 3) * CDec(valDt.Rows(1)("@1(h)")) - CDec(valDt.Rows(1)("@2(c)"))) / CDec(valDt.Rows(1)("h'の値")), 2, MidpointRounding.AwayFromZero)
+			valDt.Rows(0)("Raの値") = Math.Round(((CDec(valDt.Rows(0)("主働土圧 P1")) * CDec(valDt.Rows(0)("@1(h)")) * 1) / 2) * ((2D / 3D) * CDec(valDt.Rows(0)("@1(h)")) - CDec(valDt.Rows(0)("@2(c)"))) / CDec(valDt.Rows(0)("h'の値")), 2, MidpointRounding.AwayFromZero)
+			valDt.Rows(1)("Raの値") = Math.Round(((CDec(valDt.Rows(1)("主働土圧 P1")) * CDec(valDt.Rows(1)("@1(h)")) * 1) / 2) * ((2D / 3D) * CDec(valDt.Rows(1)("@1(h)")) - CDec(valDt.Rows(1)("@2(c)"))) / CDec(valDt.Rows(1)("h'の値")), 2, MidpointRounding.AwayFromZero)
 
 			valDt.Columns.Add("kpの値", Type.GetType("System.Decimal"))
 			' Passive coefficient. For alpha = 0 and phi' = 30: cos squared alpha minus cos

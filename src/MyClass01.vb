@@ -49,9 +49,9 @@ Public Class MyClass01
             If Not Integer.TryParse(scpStart, isc) OrElse Not Integer.TryParse(scpEnd, ival) Then
                 Return False
             End If
-            ' The text is not TryParsed here, so it must already be numeric; Integer.Parse throws
+            ' The text is not TryParsed here, so it must already be numeric; Decimal.Parse throws
             ' on other text. Both bounds are inclusive: with 1 to 10, 10 passes and 11 fails.
-            If isc > Integer.Parse(textBox.Text) OrElse Integer.Parse(textBox.Text) > ival Then
+            If isc > Decimal.Parse(textBox.Text) OrElse Decimal.Parse(textBox.Text) > ival Then
                 MessageBoxCust.Show("入力値が範囲外です。範囲:" & scpStart.ToString & "～" & scpEnd, "入力値の規定オーバー", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 If del Then
                     textBox.Clear()

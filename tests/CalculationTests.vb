@@ -50,6 +50,15 @@ Public Class CalculationTests
     End Sub
 
     <Test>
+    Public Sub AFractionalAngleIsCalculatedAsItStands()
+        Fill(frm)
+        Ctl(Of TextBox)(frm, "txtHoNaibuKaku").Text = "30.5"
+        Dim got As DataTable = Nothing
+        Calculate(frm, Sub(r) got = valDt.Copy())
+        AssertRows(got, "主働土圧係数 ka", 0.29D, 0.29D)
+    End Sub
+
+    <Test>
     Public Sub ResultWindowGivesTheVerdictsAndPrintOnlyWhenAllPass()
         For Each anzen3 In {"4.00", "10.00"}
             Fill(frm, anzen3)

@@ -146,6 +146,8 @@ Public Class MainWindowTests
             TypeInto(frm, "txtNagasa1", "")
             TypeInto(frm, "Anzenpar1", "1.5")
             Assert.That(Text("Anzenpar1"), [Is].EqualTo("1.50"))
+            TypeInto(frm, "txtHoNaibuKaku", "30.6")
+            Assert.That(Text("txtHoNaibuKaku"), [Is].EqualTo("31"))
             Assert.That(closer.Captions.Count, [Is].EqualTo(1))
         End Using
     End Sub
