@@ -472,6 +472,7 @@ Public Class MyClass01
     ''' <returns>最大値(最小値)を返す</returns>
     Public Shared Function ScopeMaxValue(ByVal value As Decimal(), ByVal scopeEnd As Decimal, Optional ByVal scopeStart As Decimal = 0D, Optional ByVal bln As Boolean = True) As Decimal
         Dim t As Integer = value.GetLength(0)
+        Dim minFound As Boolean
         Dim maxValue As Decimal
         Dim minValue As Decimal  ' 比較用
         If bln Then
@@ -496,8 +497,9 @@ Public Class MyClass01
                 ' The minimum branch only looks at values at or above scopeEnd and does not use
                 ' scopeStart.
                 If scopeEnd <= value(i) Then
-                    If minValue = Nothing Then
+                    If Not minFound Then
                         minValue = value(i)
+                        minFound = True
                     Else
                         If minValue > value(i) Then
                             minValue = value(i)
@@ -519,6 +521,7 @@ Public Class MyClass01
     ''' <returns>最大値(最小値)を返す</returns>
     Public Shared Function ScopeMaxValue(ByVal value As ArrayList, ByVal scopeEnd As Decimal, Optional ByVal scopeStart As Decimal = 0D, Optional ByVal bln As Boolean = True) As Decimal
         Dim t As Integer = value.Count
+        Dim minFound As Boolean
         Dim maxValue As Decimal
         Dim minValue As Decimal  ' 比較用
         If bln Then
@@ -539,8 +542,9 @@ Public Class MyClass01
         ElseIf Not bln Then
             For i As Integer = 0 To t - 1
                 If scopeEnd <= Decimal.Parse(value(i).ToString) Then
-                    If minValue = Nothing Then
+                    If Not minFound Then
                         minValue = Decimal.Parse(value(i).ToString)
+                        minFound = True
                     Else
                         If minValue > Decimal.Parse(value(i).ToString) Then
                             minValue = Decimal.Parse(value(i).ToString)
@@ -579,7 +583,7 @@ Public Class MyClass01
         Next
         If bln Then
             For i As Integer = 0 To t
-                If result = Nothing Then
+                If i = 0 Then
                     result = Values(i)
                 Else
                     If result < Values(i) Then
@@ -591,7 +595,7 @@ Public Class MyClass01
         ElseIf Not bln Then
             Dim result2 As Decimal  ' 比較用
             For i As Integer = 0 To t
-                If result2 = Nothing Then
+                If i = 0 Then
                     result2 = Values(i)
                 Else
                     If result2 > Values(i) Then
@@ -626,7 +630,7 @@ Public Class MyClass01
         Next
         If bln Then
             For i As Integer = 0 To t
-                If result = Nothing Then
+                If i = 0 Then
                     result = Values(i)
                     result2 = i
                 Else
@@ -642,7 +646,7 @@ Public Class MyClass01
         ElseIf Not bln Then
             Dim result3 As Decimal
             For i As Integer = 0 To t
-                If result3 = Nothing Then
+                If i = 0 Then
                     result3 = Values(i)
                     result2 = i
                 Else
@@ -679,7 +683,7 @@ Public Class MyClass01
         Next
         If bln Then
             For i As Integer = 0 To t
-                If result = Nothing Then
+                If i = 0 Then
                     result = Values(i)
                 Else
                     If result < Values(i) Then
@@ -691,7 +695,7 @@ Public Class MyClass01
         ElseIf Not bln Then
             Dim result2 As Decimal  ' 比較用
             For i As Integer = 0 To t
-                If result2 = Nothing Then
+                If i = 0 Then
                     result2 = Values(i)
                 Else
                     If result2 > Values(i) Then
@@ -713,22 +717,22 @@ Public Class MyClass01
         Dim n As Integer = table.Columns.Count - 1  ' Columns
         Dim m As Integer = table.Rows.Count - 1  ' Rows
         Dim result As Decimal
-        Dim Values(n * m) As Decimal
+        Dim Values((n + 1) * (m + 1) - 1) As Decimal
         For j As Integer = 0 To m
             For i As Integer = 0 To n
-                If Decimal.TryParse(table.Rows(j).Item(i).ToString, Values(j)) Then
+                If Decimal.TryParse(table.Rows(j).Item(i).ToString, Values(j * (n + 1) + i)) Then
                 Else
                     If bln Then
-                        Values(j) = Decimal.MinValue  ' 数値にならない時は、データベース上で一番下になる値を格納する
+                        Values(j * (n + 1) + i) = Decimal.MinValue  ' 数値にならない時は、データベース上で一番下になる値を格納する
                     ElseIf Not bln Then
-                        Values(j) = Decimal.MaxValue  ' 数値にならない時は、データベース上で一番上になる値を格納する
+                        Values(j * (n + 1) + i) = Decimal.MaxValue  ' 数値にならない時は、データベース上で一番上になる値を格納する
                     End If
                 End If
             Next
         Next
         If bln Then
-            For k As Integer = 0 To n * m
-                If result = Nothing Then
+            For k As Integer = 0 To (n + 1) * (m + 1) - 1
+                If k = 0 Then
                     result = Values(k)
                 Else
                     If result < Values(k) Then
@@ -739,8 +743,8 @@ Public Class MyClass01
             Return result
         ElseIf Not bln Then
             Dim result2 As Decimal  ' 比較用
-            For k As Integer = 0 To n * m
-                If result2 = Nothing Then
+            For k As Integer = 0 To (n + 1) * (m + 1) - 1
+                If k = 0 Then
                     result2 = Values(k)
                 Else
                     If result2 > Values(k) Then
