@@ -53,11 +53,11 @@ Public Class dlgUnitChange
         If Double.TryParse(txtVal3.Text, DblNum) = True Then
             If txtVal3.Text <> "" Then
                 If cmb3.SelectedIndex = 0 Then
-                    ' kgf to kN is × 0.00980665 and cm to mm is × 10, giving × 0.980665 overall;
-                    ' 10 kg・cm gives 9.80665 kN・mm.
-                    txtChange3.Text = Convert.ToString(CDec(txtVal3.Text) * CDec(980665 / (10 ^ 5)) / CDec(10 ^ 1)) & " [kN・mm]"
+                    ' kgf to kN is × 0.00980665 and cm to mm is × 10, giving × 0.0980665 overall;
+                    ' 10 kg・cm gives 0.980665 kN・mm.
+                    txtChange3.Text = Convert.ToString(CDec(txtVal3.Text) * CDec(980665 / (10 ^ 5)) / CDec(10 ^ 2)) & " [kN・mm]"
                 ElseIf cmb3.SelectedIndex = 1 Then
-                    txtChange3.Text = Convert.ToString(CDec(txtVal3.Text) / CDec(980665 / (10 ^ 5)) * CDec(10 ^ 1)) & " [kg・cm]"
+                    txtChange3.Text = Convert.ToString(CDec(txtVal3.Text) / CDec(980665 / (10 ^ 5)) * CDec(10 ^ 2)) & " [kg・cm]"
                 End If
             End If
         End If

@@ -117,6 +117,12 @@ Public Class MainWindowTests
                 Dim dlg As Form = frm.OwnedForms.Single()
                 If d.Item3 <> "" Then
                     Assert.That(dlg.Controls.Find(d.Item2, True)(0).Text, [Is].EqualTo(If(unit = 0, d.Item3, d.Item4)))
+                Else
+                    Dim conv = DirectCast(dlg, dlgUnitChange)
+                    conv.txtVal3.Text = If(unit = 0, "10", "0.980665")
+                    conv.cmb3.SelectedIndex = unit
+                    conv.btmDo.PerformClick()
+                    Assert.That(conv.txtChange3.Text, [Is].EqualTo(If(unit = 0, "0.980665 [kN・mm]", "10.0 [kg・cm]")))
                 End If
                 dlg.Close()
                 Assert.That(d.Item1.Enabled, [Is].True)
