@@ -304,10 +304,10 @@ Handles Anzenpar4.GotFocus
             ' Each SI value is the kgf/cm² figure below times 0.0980665, shown to two decimals.
             ' For example, 135 gives 13.2389775, shown as "13.24"; 105, 195 and 150 give "10.30",
             ' "19.12" and "14.71".
-            Dim syurui1 As String = Format(CDec(13.2389775D), "###0.00")
-            Dim syurui2 As String = Format(CDec(10.2969825D), "###0.00")
-            Dim syurui3 As String = Format(CDec(19.1229675D), "###0.00")
-            Dim syurui4 As String = Format(CDec(14.709975D), "###0.00")
+            Dim syurui1 As String = Format(13.2389775D, "###0.00")
+            Dim syurui2 As String = Format(10.2969825D, "###0.00")
+            Dim syurui3 As String = Format(19.1229675D, "###0.00")
+            Dim syurui4 As String = Format(14.709975D, "###0.00")
 
             ' These index ranges follow the item order in ZaishitsuCmbSetting: 1-8 and 9-14 are
             ' the two groups of 針葉樹 entries, 15 is かし, and 16-19 are the other 広葉樹 entries.

@@ -156,11 +156,10 @@ Partial Public Class FrmMain
         End If
 
         Dim val As Double
-        Dim HENSU11 = txtNagasa1.Text.ToString
         ' The diameter is parsed first so that CDec below is only reached with numeric text. With
         ' an empty or non-numeric diameter there is no upper limit yet, so only the label is
         ' reset.
-        If (Double.TryParse(HENSU11, System.Globalization.NumberStyles.Any, _
+        If (Double.TryParse(txtNagasa1.Text, System.Globalization.NumberStyles.Any, _
             System.Globalization.NumberFormatInfo.InvariantInfo, val)) Then
 
 

@@ -36,8 +36,8 @@ Partial Public Class FrmMain
 				' Every column is added on each click, so valDt must arrive with no columns. A
 				' name that already exists makes Columns.Add throw.
 				valDt.Columns.Add("鉄塔No", Type.GetType("System.String"))
-				valDt.Rows(0)("鉄塔No") = CType(txtTettoNo, TextBox).Text
-				valDt.Rows(1)("鉄塔No") = CType(txtTettoNo, TextBox).Text
+				valDt.Rows(0)("鉄塔No") = txtTettoNo.Text
+				valDt.Rows(1)("鉄塔No") = txtTettoNo.Text
 				' ▼Excel計算書で常に1行目に値が入るため、行がずれ込まないようにする　2012/12/17
 				intGyo = intGyo + 1
 				' ▲ここまで
@@ -122,8 +122,8 @@ Partial Public Class FrmMain
 				'単位が「kN」の場合の確認
 			Else
 				valDt.Columns.Add("鉄塔No", Type.GetType("System.String"))
-				valDt.Rows(0)("鉄塔No") = CType(txtTettoNo, TextBox).Text
-				valDt.Rows(1)("鉄塔No") = CType(txtTettoNo, TextBox).Text
+				valDt.Rows(0)("鉄塔No") = txtTettoNo.Text
+				valDt.Rows(1)("鉄塔No") = txtTettoNo.Text
 
 				valDt.Columns.Add("掘削土の内部摩擦角", Type.GetType("System.Decimal"))
 				valDt.Rows(0)("掘削土の内部摩擦角") = Decimal.Parse(txtHoNaibuKaku.Text)

@@ -295,11 +295,9 @@ Public Class MyClass01
         ' change the culture used by the rest of the program.
         Dim ci As New System.Globalization.CultureInfo("ja-JP", True)
         ci.DateTimeFormat.Calendar = New System.Globalization.JapaneseCalendar()
-        Dim wStr As String
         ' gg is the era name and yy the two-digit year within that era, so year 5 of an era prints
         ' as 05.
-        wStr = DateTime.Now.ToString("ggyy年M月d日", ci)
-        Return wStr
+        Return DateTime.Now.ToString("ggyy年M月d日", ci)
     End Function
 
     ''' <summary>
@@ -309,9 +307,7 @@ Public Class MyClass01
     Public Shared Function DateTimeJpn(ByVal dateTime As DateTime) As String
         Dim ci As New System.Globalization.CultureInfo("ja-JP", True)
         ci.DateTimeFormat.Calendar = New System.Globalization.JapaneseCalendar()
-        Dim wStr As String
-        wStr = dateTime.ToString("ggyy年M月d日", ci)
-        Return wStr
+        Return dateTime.ToString("ggyy年M月d日", ci)
     End Function
 #End Region
 

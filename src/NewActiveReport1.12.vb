@@ -15,11 +15,9 @@ Partial Public Class NewActiveReport1
         '和暦=明治/大正/昭和/平成
         jpdate.DateTimeFormat.Calendar = _
       New System.Globalization.JapaneseCalendar()
-        Dim wday As String
         ' gg gives the era name and yy the era year padded to two digits; month and day have no
         ' leading zero.
-        wday = DateTime.Now.ToString("ggyy年M月d日", jpdate)
-        Return wday
+        Return DateTime.Now.ToString("ggyy年M月d日", jpdate)
     End Function
 
 
