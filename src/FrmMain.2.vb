@@ -20,7 +20,7 @@ Partial Public Class FrmMain
     Private WithEvents txtNagasa6 As TextBox
     Private WithEvents btnExit As Button
     Private WithEvents cmbWireSyurui As ComboBox
-    Private WithEvents cmdDoshitsuKei As ComboBox
+    Private WithEvents cmbDoshitsuKei As ComboBox
     Private WithEvents txtChiDoshitsu As TextBox
 
 End Class

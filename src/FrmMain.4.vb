@@ -267,8 +267,8 @@ Handles Anzenpar4.GotFocus
     End Sub
 
     '地盤 集約
-    Private Sub cmdDoshitsuKei_GotFocus(ByVal sender As Object, ByVal e As EventArgs) _
-   Handles cmdDoshitsuKei.GotFocus
+    Private Sub cmbDoshitsuKei_GotFocus(ByVal sender As Object, ByVal e As EventArgs) _
+   Handles cmbDoshitsuKei.GotFocus
 
         lineCnt = 0
         line(lineCnt) = "　<<地盤>>"
@@ -357,11 +357,11 @@ Handles Anzenpar4.GotFocus
             End If
         End If
     End Sub
-    Private Sub cmdDoshitsuKei_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmdDoshitsuKei.SelectedIndexChanged
+    Private Sub cmbDoshitsuKei_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbDoshitsuKei.SelectedIndexChanged
         ' 参考値連動がオンの場合のみ、地盤の土質係数(×10^6 kg/m3)を設定する。SIは×9.80665
         If tsmSankouRendou.Checked Then
             Dim keisu As Decimal = 0
-            Select Case cmdDoshitsuKei.SelectedIndex
+            Select Case cmbDoshitsuKei.SelectedIndex
                 Case 1
                     keisu = 4.0D
                 Case 2
@@ -507,7 +507,7 @@ Anzenpar2.KeyPress, Anzenpar3.KeyPress, Anzenpar4.KeyPress, txtMageOuryoku.KeyPr
             e.Handled = True
         End If
     End Sub
-    Private Sub Anzenpar1_KeyPress(ByVal sender As Object, _
+    Private Sub txtChiNaibuKaku_KeyPress(ByVal sender As Object, _
     ByVal e As System.Windows.Forms.KeyPressEventArgs) _
     Handles txtChiNaibuKaku.KeyPress, txtKakuI.KeyPress, txtKakuθ.KeyPress, txtKakuα.KeyPress, txtHoNaibuKaku.KeyPress
         Dim keypress As Short = Asc(e.KeyChar)
@@ -537,7 +537,7 @@ Anzenpar2.KeyPress, Anzenpar3.KeyPress, Anzenpar4.KeyPress, txtMageOuryoku.KeyPr
     'ワイヤ種類のエンター押下
     Private Sub cmbZaishi_KeyPress(ByVal sender As Object, _
          ByVal e As System.Windows.Forms.KeyPressEventArgs) _
-         Handles cmbZaishi.KeyPress, cmbWireSyurui.KeyPress, cmdDoshitsuKei.KeyPress
+         Handles cmbZaishi.KeyPress, cmbWireSyurui.KeyPress, cmbDoshitsuKei.KeyPress
 
         Dim keypress As Short = Asc(e.KeyChar)
 
@@ -557,7 +557,7 @@ Anzenpar2.KeyPress, Anzenpar3.KeyPress, Anzenpar4.KeyPress, txtMageOuryoku.KeyPr
 
     Private Sub cmbWireSyurui_KeyDown _
         (ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) _
-         Handles cmbWireSyurui.KeyDown, cmdDoshitsuKei.KeyDown, cmbZaishi.KeyDown
+         Handles cmbWireSyurui.KeyDown, cmbDoshitsuKei.KeyDown, cmbZaishi.KeyDown
 
         ' Delete does not raise KeyPress, so it is suppressed here to keep it from editing the
         ' combo box text.
@@ -638,7 +638,7 @@ Anzenpar2.KeyPress, Anzenpar3.KeyPress, Anzenpar4.KeyPress, txtMageOuryoku.KeyPr
     End Sub
 
     Private Sub ControlValueClear_TaniChange()
-        cmdDoshitsuKei.SelectedIndex = 0
+        cmbDoshitsuKei.SelectedIndex = 0
         cmbZaishi.SelectedIndex = 0
         txtChiDoshitsu.Clear()
         txtMageOuryoku.Clear()

@@ -13,8 +13,8 @@ Partial Public Class FrmMain
     Private Sub cmdJibanset()
         '地盤種類プロパティ設定
 
-        Me.cmdDoshitsuKei.ContextMenu = New System.Windows.Forms.ContextMenu
-        With Me.cmdDoshitsuKei.Items
+        Me.cmbDoshitsuKei.ContextMenu = New System.Windows.Forms.ContextMenu
+        With Me.cmbDoshitsuKei.Items
             ' The blank first entry lets the combo show no soil type. The entries after it keep
             ' this fixed order.
             .Add("")

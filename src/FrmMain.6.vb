@@ -116,8 +116,8 @@ Partial Public Class FrmMain
 				valDt.Rows(1)("ワイヤ情報") = Me.cmbWireSyurui.SelectedItem.ToString
 
 				valDt.Columns.Add("土の種類", Type.GetType("System.String"))
-				valDt.Rows(0)("土の種類") = Me.cmdDoshitsuKei.SelectedItem.ToString
-				valDt.Rows(1)("土の種類") = Me.cmdDoshitsuKei.SelectedItem.ToString
+				valDt.Rows(0)("土の種類") = Me.cmbDoshitsuKei.SelectedItem.ToString
+				valDt.Rows(1)("土の種類") = Me.cmbDoshitsuKei.SelectedItem.ToString
 
 				'単位が「kN」の場合の確認
 			Else

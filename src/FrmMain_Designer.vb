@@ -88,7 +88,7 @@ Partial Class FrmMain
         Me.Label40 = New System.Windows.Forms.Label
         Me.Label30 = New System.Windows.Forms.Label
         Me.Label16 = New System.Windows.Forms.Label
-        Me.cmdDoshitsuKei = New System.Windows.Forms.ComboBox
+        Me.cmbDoshitsuKei = New System.Windows.Forms.ComboBox
         Me.lblDoshitsukei = New System.Windows.Forms.Label
         Me.txtTettoNo = New Gslsn08.Win.Forms.TextBox_Cust
         Me.lblTanChiNaibuKaku = New System.Windows.Forms.Label
@@ -919,7 +919,7 @@ Partial Class FrmMain
         Me.gpbDoshitsuJyouken.Controls.Add(Me.Label40)
         Me.gpbDoshitsuJyouken.Controls.Add(Me.Label30)
         Me.gpbDoshitsuJyouken.Controls.Add(Me.Label16)
-        Me.gpbDoshitsuJyouken.Controls.Add(Me.cmdDoshitsuKei)
+        Me.gpbDoshitsuJyouken.Controls.Add(Me.cmbDoshitsuKei)
         Me.gpbDoshitsuJyouken.Controls.Add(Me.lblDoshitsukei)
         Me.gpbDoshitsuJyouken.Controls.Add(Me.txtTettoNo)
         Me.gpbDoshitsuJyouken.Controls.Add(Label4)
@@ -992,14 +992,14 @@ Partial Class FrmMain
         Me.Label16.TabIndex = 63
         Me.Label16.Text = "×10"
         '
-        'cmdDoshitsuKei
+        'cmbDoshitsuKei
         '
-        Me.cmdDoshitsuKei.FormattingEnabled = True
-        Me.cmdDoshitsuKei.Location = New System.Drawing.Point(45, 139)
-        Me.cmdDoshitsuKei.Name = "cmdDoshitsuKei"
-        Me.cmdDoshitsuKei.Size = New System.Drawing.Size(208, MAXLINE)
-        Me.cmdDoshitsuKei.TabIndex = 5
-        Me.cmdDoshitsuKei.Tag = "地盤"
+        Me.cmbDoshitsuKei.FormattingEnabled = True
+        Me.cmbDoshitsuKei.Location = New System.Drawing.Point(45, 139)
+        Me.cmbDoshitsuKei.Name = "cmbDoshitsuKei"
+        Me.cmbDoshitsuKei.Size = New System.Drawing.Size(208, MAXLINE)
+        Me.cmbDoshitsuKei.TabIndex = 5
+        Me.cmbDoshitsuKei.Tag = "地盤"
         '
         'lblDoshitsukei
         '

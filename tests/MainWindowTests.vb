@@ -31,7 +31,7 @@ Public Class MainWindowTests
     <Test>
     Public Sub GroundChoiceFillsKDashInEachUnitSystem()
         frm.tsmSankouRendou.Checked = True
-        Dim ground = Ctl(Of ComboBox)(frm, "cmdDoshitsuKei")
+        Dim ground = Ctl(Of ComboBox)(frm, "cmbDoshitsuKei")
         ground.SelectedIndex = 1
         Assert.That(Text("txtChiDoshitsu"), [Is].EqualTo("4.00"))
         ground.SelectedIndex = 4

@@ -131,7 +131,7 @@ Public Module Inputs
         For Each pair In texts
             frm.Controls.Find(pair.Key, True)(0).Text = pair.Value
         Next
-        Ctl(Of ComboBox)(frm, "cmdDoshitsuKei").SelectedIndex = 1
+        Ctl(Of ComboBox)(frm, "cmbDoshitsuKei").SelectedIndex = 1
         Ctl(Of ComboBox)(frm, "cmbZaishi").SelectedIndex = 1
         Ctl(Of ComboBox)(frm, "cmbWireSyurui").SelectedIndex = 1
     End Sub
