@@ -21,7 +21,7 @@ Public Class CalculationTests
         Assert.That(CDec(dt.Rows(1)(column)), [Is].EqualTo(si), column & " (SI)")
     End Sub
 
-    ' Worked out from the formulas of FrmMain.6.vb for φ1 = φ2 = 30°, γ1 = γ2 = 1.80 t/m3, K' = 4.00,
+    ' Worked out from the formulas of FrmMain.Calculation.vb for φ1 = φ2 = 30°, γ1 = γ2 = 1.80 t/m3, K' = 4.00,
     ' σc = 135 kg/cm2, h = 2.0, c = 0.5, i = 0, θ = 30, α = 0, D = 10, a = 15, B1 = 1.0, b = 15 and a
     ' rope of 5.82 tf (57.07 kN): ka = cos30 / (1 + √(2 sin30 sin30 / cos0))² = 0.30, P1 = γ1 h B1 ka,
     ' y = 0.08 h, h' = h - c + y, Ra = P1 h / 2 (2h/3 - c) / h', Kp = 3.00, x = √(1.5 Ra 2 / (γ2 Kp 3 a / 100)),
