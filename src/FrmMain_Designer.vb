@@ -231,7 +231,7 @@ Partial Class FrmMain
         'Label32
         '
         Label32.AutoSize = True
-        Label32.Location = New System.Drawing.Point(5, MAXLINE)
+        Label32.Location = New System.Drawing.Point(5, 20)
         Label32.Name = "Label32"
         Label32.Size = New System.Drawing.Size(53, 12)
         Label32.TabIndex = 16
@@ -746,7 +746,7 @@ Partial Class FrmMain
         Me.msp.Name = "msp"
         Me.msp.Padding = New System.Windows.Forms.Padding(6, 1, 0, 2)
         Me.msp.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
-        Me.msp.Size = New System.Drawing.Size(994, MAXLINE)
+        Me.msp.Size = New System.Drawing.Size(994, 20)
         Me.msp.TabIndex = 23
         Me.msp.Text = "MenuStrip1"
         '
@@ -997,7 +997,7 @@ Partial Class FrmMain
         Me.cmbDoshitsuKei.FormattingEnabled = True
         Me.cmbDoshitsuKei.Location = New System.Drawing.Point(45, 139)
         Me.cmbDoshitsuKei.Name = "cmbDoshitsuKei"
-        Me.cmbDoshitsuKei.Size = New System.Drawing.Size(208, MAXLINE)
+        Me.cmbDoshitsuKei.Size = New System.Drawing.Size(208, 20)
         Me.cmbDoshitsuKei.TabIndex = 5
         Me.cmbDoshitsuKei.Tag = "地盤"
         '
@@ -1085,7 +1085,7 @@ Partial Class FrmMain
         Me.cmbZaishi.FormattingEnabled = True
         Me.cmbZaishi.Location = New System.Drawing.Point(108, 189)
         Me.cmbZaishi.Name = "cmbZaishi"
-        Me.cmbZaishi.Size = New System.Drawing.Size(145, MAXLINE)
+        Me.cmbZaishi.Size = New System.Drawing.Size(145, 20)
         Me.cmbZaishi.TabIndex = 7
         Me.cmbZaishi.Tag = "柵杭材資"
         '
@@ -1423,7 +1423,7 @@ Partial Class FrmMain
         Me.cmbWireSyurui.FormattingEnabled = True
         Me.cmbWireSyurui.Location = New System.Drawing.Point(86, 18)
         Me.cmbWireSyurui.Name = "cmbWireSyurui"
-        Me.cmbWireSyurui.Size = New System.Drawing.Size(210, MAXLINE)
+        Me.cmbWireSyurui.Size = New System.Drawing.Size(210, 20)
         Me.cmbWireSyurui.TabIndex = 0
         Me.cmbWireSyurui.Tag = "ワイヤの種類"
         '
