@@ -24,16 +24,10 @@ Namespace SharedProject
         Public Const WirePath As String = "C:/PLCData/Wire.mdb"
 
         ''' <summary>
-        ''' The wire-rope table read from C:/PLCData/Wire.mdb (no rows when the file is missing).
+        ''' The wire-rope table read from C:/PLCData/Wire.mdb.
         ''' </summary>
         Public Shared Function GetDtWire() As DataTable
             Dim table As New DataTable("Wire")
-            If Not File.Exists(WirePath) Then
-                table.Columns.Add("合成種別名", GetType(String))
-                table.Columns.Add("切断荷重_CGS", GetType(Decimal))
-                table.Columns.Add("切断荷重_SI", GetType(Decimal))
-                Return table
-            End If
             Using stream As Stream = File.OpenRead(WirePath)
                 table.ReadXml(stream)
             End Using
